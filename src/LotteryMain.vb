@@ -42,7 +42,7 @@ Public Class LotteryMain
 
     Private Sub OpenPB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenPB.Click
         My.Computer.FileSystem.CurrentDirectory = infopath
-        Process.Start("PowerBall.txt")
+        Process.Start("Powerball.txt")
     End Sub
 
     Private Sub OpenMM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenMM.Click
