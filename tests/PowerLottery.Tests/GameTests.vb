@@ -103,7 +103,7 @@ Public Class GameTests
                    game.Press("SavNum")
                    Assert.True(game.Item(game.OpenItem).Enabled)
                    Dim delete = game.Item(game.DeleteItem)
-                   Assert.Equal(Nothing, Answer(Sub() delete.PerformClick()))
+                   Assert.Null(Answer(Sub() delete.PerformClick()))
                    Assert.False(File.Exists(game.SavedFile))
                    Assert.False(delete.Enabled)
                    Assert.Equal("0", game.Box("s2d"))

@@ -49,14 +49,10 @@ Public Class LotteryMainTests
                    start.PowerLotteryDataToolStripMenuItem.PerformClick()
                    start.PowerBallDataToolStripMenuItem.PerformClick()
                    start.MegaMillionsDataToolStripMenuItem1.PerformClick()
-                   Dim windows As New Dictionary(Of Form, String) From {
-                       {Forms.AboutPLP, Forms.AboutPLP.JustPLP.Text},
-                       {Forms.AboutPB, Forms.AboutPB.JustPB.Text},
-                       {Forms.AboutMM, Forms.AboutMM.JustMM.Text}}
-                   Assert.Contains("1 to 69", windows(Forms.AboutPLP))
-                   Assert.Contains("1 to 69", windows(Forms.AboutPB))
-                   Assert.Contains("1 to 70", windows(Forms.AboutMM))
-                   For Each window In windows.Keys
+                   Assert.Contains("1 to 69", Forms.AboutPLP.JustPLP.Text)
+                   Assert.Contains("1 to 69", Forms.AboutPB.JustPB.Text)
+                   Assert.Contains("1 to 70", Forms.AboutMM.JustMM.Text)
+                   For Each window As Form In {Forms.AboutPLP, Forms.AboutPB, Forms.AboutMM}
                        Assert.True(window.Visible)
                        DirectCast(window.MainMenuStrip.Items("ExitToolStripMenuItem"), ToolStripMenuItem).PerformClick()
                        Assert.True(window.IsDisposed)
