@@ -193,7 +193,7 @@ Its5:
         Next
     End Sub
     ''' <summary>
-    ''' didyou is " " until the first draw, "No" after a draw or a delete, and "Yes" after a save,
+    ''' didyou is " " until the first draw, "No" after a draw or a later delete, and "Yes" after a save,
     ''' so one set is never appended twice.
     ''' </summary>
     Private Sub SavNum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SavNum.Click
@@ -239,11 +239,16 @@ Its5:
         ' The dialogs let the user confirm the delete, and DoNothing means a cancel does not
         ' throw.
         My.Computer.FileSystem.DeleteFile("MegaMillions.txt", FileIO.UIOption.AllDialogs, FileIO.RecycleOption.SendToRecycleBin, FileIO.UICancelOption.DoNothing)
+        ' A cancelled delete leaves the file, so the menu and the counts stay as they are.
+        If My.Computer.FileSystem.FileExists("MegaMillions.txt") Then Exit Sub
         OMM.Enabled = False
         DMM.Enabled = False
-        didyou = "No"
+        ' Before the first draw there is no set to save again, so Save keeps asking for one.
+        If didyou <> " " Then
+            didyou = "No"
+            Saved.Text = didyou
+        End If
         nsaved = "0"
-        Saved.Text = didyou
         s2d.Text = nsaved
     End Sub
 

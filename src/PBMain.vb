@@ -259,13 +259,18 @@ forth:  Randomize()                      ' Initial Seeds Powerball Generator
         My.Computer.FileSystem.DeleteFile("Powerball.txt", FileIO.UIOption.AllDialogs, _
                                           FileIO.RecycleOption.SendToRecycleBin, _
                                           FileIO.UICancelOption.DoNothing)
+        ' A cancelled delete leaves the file, so the menu and the counts stay as they are.
+        If My.Computer.FileSystem.FileExists("Powerball.txt") Then Exit Sub
         pbo.Enabled = False
         pbd.Enabled = False
-        ' After the file is deleted, the shown set is treated as unsaved so it can be written to a
-        ' new file, and the save count starts again from zero.
-        didyou = "No"
+        ' After the file is deleted, a shown set is treated as unsaved so it can be written to a
+        ' new file, and the save count starts again from zero. Before the first Generate there is
+        ' no set, so Save still asks for one.
+        If didyou <> " " Then
+            didyou = "No"
+            Saved.Text = didyou
+        End If
         nsaved = "0"
-        Saved.Text = didyou
         s2d.Text = CStr(nsaved)
     End Sub
 

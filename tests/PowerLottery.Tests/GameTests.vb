@@ -99,6 +99,12 @@ Public Class GameTests
                    Assert.False(game.Item(game.OpenItem).Enabled)
                    Assert.False(game.Item(game.DeleteItem).Enabled)
 
+                   File.WriteAllText(game.SavedFile, "An earlier session's numbers")
+                   Assert.Null(Answer(Sub() game.Item(game.DeleteItem).PerformClick()))
+                   Assert.False(File.Exists(game.SavedFile))
+                   Assert.Equal("Generate First, Then Save!", game.Press("SavNum"))
+                   Assert.False(File.Exists(game.SavedFile))
+
                    game.Press("GenNum")
                    game.Press("SavNum")
                    Assert.True(game.Item(game.OpenItem).Enabled)
