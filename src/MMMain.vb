@@ -106,13 +106,13 @@ Its1:
         Randomize()
         T = Int(Rnd() * 1000 + 1)
         For S = 1 To T
-            one = Int(Int((70 * Rnd()) + 1))
+            one = Int((70 * Rnd()) + 1)
         Next
 Its2:
         Randomize()
         T = Int(Rnd() * 1000 + 1)
         For S = 1 To T
-            two = Int(Int((70 * Rnd()) + 1))
+            two = Int((70 * Rnd()) + 1)
         Next
         ' A repeat of an earlier ball jumps back and redraws, so the five white balls are always
         ' different.
@@ -121,7 +121,7 @@ Its3:
         Randomize()
         T = Int(Rnd() * 1000 + 1)
         For S = 1 To T
-            three = Int(Int((70 * Rnd()) + 1))
+            three = Int((70 * Rnd()) + 1)
         Next
         If three = one Then GoTo Its3
         If three = two Then GoTo Its3
@@ -129,7 +129,7 @@ Its4:
         Randomize()
         T = Int(Rnd() * 1000 + 1)
         For S = 1 To T
-            four = Int(Int((70 * Rnd()) + 1))
+            four = Int((70 * Rnd()) + 1)
         Next
         If four = one Then GoTo Its4
         If four = two Then GoTo Its4
@@ -138,7 +138,7 @@ Its5:
         Randomize()
         T = Int(Rnd() * 1000 + 1)
         For S = 1 To T
-            five = Int(Int((70 * Rnd()) + 1))
+            five = Int((70 * Rnd()) + 1)
         Next
         If five = one Then GoTo Its5
         If five = two Then GoTo Its5
@@ -169,7 +169,7 @@ Its5:
         Randomize()
         T = Int(Rnd() * 1000 + 1)
         For S = 1 To T
-            sex = Int(Int((25 * Rnd()) + 1))
+            sex = Int((25 * Rnd()) + 1)
             MMBall.Text = sex
         Next
         gen.Text = ngen

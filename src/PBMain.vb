@@ -119,12 +119,12 @@ Public Class PBMain
         T = Int(Rnd() * 1000 + 1)        ' Picks Random Number
         For S = 1 To T                   ' Rotates 1 - 1000 Times
             ' Rnd() is below 1, so this gives 1 to 69: 0.0 gives 1 and 0.9999 gives 69.
-            one = Int(Int(69 * Rnd() + 1))
+            one = Int(69 * Rnd() + 1)
         Next S
 first:  Randomize()                      ' Initial Seeds Powerball Generators
         T = Int(Rnd() * 1000 + 1)        '  /\
         For S = 1 To T
-            two = Int(Int(69 * Rnd() + 1))
+            two = Int(69 * Rnd() + 1)
         Next S
         ' Each white ball is redrawn until it differs from every earlier one, so the five numbers
         ' are always distinct.
@@ -132,14 +132,14 @@ first:  Randomize()                      ' Initial Seeds Powerball Generators
 second: Randomize()                      ' Initial Seeds Powerball Generator
         T = Int(Rnd() * 1000 + 1)        '  /\
         For S = 1 To T
-            three = Int(Int(69 * Rnd() + 1))
+            three = Int(69 * Rnd() + 1)
         Next S
         If three = one Then GoTo second
         If three = two Then GoTo second
 third:  Randomize()                      ' Initial Seeds Powerball Generator
         T = Int(Rnd() * 1000 + 1)        ' /\
         For S = 1 To T
-            four = Int(Int(69 * Rnd() + 1))
+            four = Int(69 * Rnd() + 1)
         Next S
         If four = one Then GoTo third
         If four = two Then GoTo third
@@ -147,7 +147,7 @@ third:  Randomize()                      ' Initial Seeds Powerball Generator
 forth:  Randomize()                      ' Initial Seeds Powerball Generator
         T = Int(Rnd() * 1000 + 1)        ' /\
         For S = 1 To T
-            five = Int(Int(69 * Rnd() + 1))
+            five = Int(69 * Rnd() + 1)
         Next S
         If five = one Then GoTo forth
         If five = two Then GoTo forth
@@ -175,7 +175,7 @@ forth:  Randomize()                      ' Initial Seeds Powerball Generator
         T = Int(Rnd() * 1000 + 1)        ' Picks A Random Number
         For S = 1 To T                   ' Cycles 1 - 1000
             ' The Power Ball is drawn from 1 to 26 on its own and may repeat a white ball number.
-            sex = Int(Int(26 * Rnd() + 1))
+            sex = Int(26 * Rnd() + 1)
             ' The box is refreshed on every pass, and the last value drawn is the one left
             ' showing.
             PBall.Text = CStr(sex)
