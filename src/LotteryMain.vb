@@ -6,7 +6,6 @@ Public Class LotteryMain
 
     Dim pathinfo As String
     Dim infopath As String
-    Dim NPAD As String
 
     Private Sub PBNumbers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PBNumbers.Click
         PBMain.Show()

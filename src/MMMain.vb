@@ -1,5 +1,3 @@
-Imports System.Environment
-Imports System.IO
 Public Class MMMain
     Dim T As Long
     Dim one, two, three, four, five As Integer
@@ -7,9 +5,8 @@ Public Class MMMain
     Dim sex As Integer
     Dim S As Long
     Dim didyou As String
-    Dim nsaved, how_many, ngen As Integer
-    Dim NPAD, FName As String
-    Dim makesure, addinfo, pathinfo As String
+    Dim nsaved, ngen As Integer
+    Dim addinfo, pathinfo As String
     Dim infopath As String
     Dim ballArray(4) As Integer
     Dim nTemp As Integer
@@ -28,7 +25,6 @@ Public Class MMMain
             My.Computer.FileSystem.CreateDirectory(pathinfo)
         End If
         didyou = " "
-        how_many = "0"
         Saved.Text = "ô¿ô"
         ngen = "0"
         nsaved = "0"

@@ -14,11 +14,7 @@ Public Class PBMain
     Private S As Long
     Private didyou As String       'Tells You If Saved (Yes Or No)
     Private nsaved As Integer      'Keeps Count Of Number Of Saves
-    Private how_many As Integer
     Private ngen As Integer        'Keeps Count Of Number Of Generations
-    Private NPAD As String
-    Private FName As String
-    Private makesure As String
     Private addinfo As String
     Private pathinfo As String     'Holds Temporary file path
     Private infopath As String     'Holds App Path
@@ -41,7 +37,6 @@ Public Class PBMain
         End If
 
         didyou = " "
-        how_many = "0"
         Saved.Text = "ô¿ô"
         ngen = "0"
         nsaved = "0"
