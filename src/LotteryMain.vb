@@ -95,8 +95,7 @@ Public Class LotteryMain
 
         ' Clicks under Files move the current directory to the data folder. Opening this menu
         ' moves it back so the documentation files are found beside the executable.
-        Dim spath As String = Application.StartupPath
-        My.Computer.FileSystem.CurrentDirectory = spath
+        My.Computer.FileSystem.CurrentDirectory = Application.StartupPath
 
     End Sub
 
